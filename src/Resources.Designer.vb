@@ -9,7 +9,7 @@ Namespace My.Resources
         Private resourceCulture As Global.System.Globalization.CultureInfo
 
         Sub New()
-            LoIpYUvrHvtibbNCTP.JAZJOILdxHAva2EamN.kLjw4iIsCLsZtxc4lksN0j()
+            ObfuscatorRuntime.Startup.Initialize()
         End Sub
 
         '<summary>
@@ -19,7 +19,7 @@ Namespace My.Resources
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim o As New Global.System.Resources.ResourceManager(hlJsiZD8muNNR6Lye0.uv14W2K968x9E3rKEX.INIbIBo8Q8(0), GetType(Resources).Assembly)
+                    Dim o As New Global.System.Resources.ResourceManager(ObfuscatorRuntime.HiddenStrings.GetString(0), GetType(Resources).Assembly)
                     resourceMan = o
                 End If
                 Return resourceMan
