@@ -19,8 +19,7 @@ Namespace My.Resources
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim o As New Global.System.Resources.ResourceManager(ObfuscatorRuntime.HiddenStrings.GetString(0), GetType(Resources).Assembly)
-                    resourceMan = o
+                    resourceMan = New Global.System.Resources.ResourceManager(ObfuscatorRuntime.HiddenStrings.GetString(0), GetType(Resources).Assembly)
                 End If
                 Return resourceMan
             End Get
